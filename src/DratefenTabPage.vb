@@ -1,0 +1,4 @@
+' The wizard's own TabPage: the designer sets only standard properties on it.
+Public Class DratefenTabPage
+    Inherits TabPage
+End Class
