@@ -57,7 +57,7 @@ Namespace Global.Controlli
             Return CByte(v And &HFF)
         End Function
 
-        Public Shared Function CRC16(ByVal b() As Byte, ByVal count As Integer) As Integer
+        Friend Shared Function CRC16(ByVal b() As Byte, ByVal count As Integer) As Integer
             Dim crc As Integer = &HFFFF
             For k As Integer = 0 To count - 1
                 crc = crc Xor b(k)
