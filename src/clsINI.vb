@@ -18,8 +18,8 @@ Public Module clsINI
         If Not Directory.Exists(dir) Then Directory.CreateDirectory(dir)
         Dim lines As New List(Of String)
         If IO.File.Exists(file) Then lines.AddRange(IO.File.ReadAllLines(file))
-        Dim s As Integer = FindSection(lines.ToArray(), section)
-        Dim i As Integer = FindKey(lines.ToArray(), s, key)
+        Dim s As Integer = FindSection(lines, section)
+        Dim i As Integer = FindKey(lines, s, key)
         If i >= 0 Then
             lines(i) = key & "=" & value
         ElseIf s < 0 Then
@@ -41,17 +41,17 @@ Public Module clsINI
         Return line.Trim().StartsWith("[") AndAlso line.Trim().EndsWith("]")
     End Function
 
-    Private Function FindSection(ByVal lines() As String, ByVal section As String) As Integer
-        For k As Integer = 0 To lines.Length - 1
+    Private Function FindSection(ByVal lines As IList(Of String), ByVal section As String) As Integer
+        For k As Integer = 0 To lines.Count - 1
             If String.Equals(lines(k).Trim(), "[" & section & "]", StringComparison.OrdinalIgnoreCase) Then Return k
         Next
         Return -1
     End Function
 
     ' The line of key inside the section that starts at line s, or -1.
-    Private Function FindKey(ByVal lines() As String, ByVal s As Integer, ByVal key As String) As Integer
+    Private Function FindKey(ByVal lines As IList(Of String), ByVal s As Integer, ByVal key As String) As Integer
         If s < 0 Then Return -1
-        For k As Integer = s + 1 To lines.Length - 1
+        For k As Integer = s + 1 To lines.Count - 1
             If IsSection(lines(k)) Then Exit For
             Dim p As Integer = lines(k).IndexOf("=")
             If p > 0 AndAlso String.Equals(lines(k).Substring(0, p).Trim(), key, StringComparison.OrdinalIgnoreCase) Then Return k
