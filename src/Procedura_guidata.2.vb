@@ -307,7 +307,7 @@ Partial Public Class Procedura_guidata
         sr = False
         Return sr
     End Function
-    Private Sub btnRicercaAut_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnRicercaAut_Click(sender As System.Object, e As System.EventArgs) Handles btnRicercaAut.Click
 
 
         stato = 2
@@ -542,7 +542,7 @@ Partial Public Class Procedura_guidata
     End Sub
 
 
-    Private Sub btnOffline_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnOffline_Click(sender As System.Object, e As System.EventArgs) Handles btnOffline.Click
         'connessione in offline
         ' E' possibile accedere a tutti gli elementi
         stato = 7
@@ -691,7 +691,7 @@ Partial Public Class Procedura_guidata
         nuovaTab()
     End Sub
 
-    Private Sub btnSaveCfgFile_Click(sender As System.Object, e As System.EventArgs)
+    Private Sub btnSaveCfgFile_Click(sender As System.Object, e As System.EventArgs) Handles btnSaveCfgFile.Click
         Try
 
             Dim dlg As New SaveFileDialog()

@@ -530,7 +530,7 @@ Partial Public Class Procedura_guidata
         Me.UpdateStyles()
     End Sub
 
-    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ToolStripMenuItem1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripMenuItem1.Click
         wkdir = INI_LEGGI(inifile, sezGenerale, keyWkDir, "")
         Dim fol As New FolderBrowserDialog
         fol.Description = My.Resources.WorkDir
@@ -542,7 +542,7 @@ Partial Public Class Procedura_guidata
         End If
     End Sub
 
-    Private Sub btnStopRicAut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnStopRicAut_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnStopRicAut.Click
         Timer3.Stop()
         stato = 1
         txtStato.Text = My.Resources.StNonConnesso
@@ -670,7 +670,7 @@ Partial Public Class Procedura_guidata
         nuovaTab()
     End Sub
 
-    Private Sub ButtonTornaMenuCfg_Click(sender As Object, e As EventArgs)
+    Private Sub ButtonTornaMenuCfg_Click(sender As Object, e As EventArgs) Handles ButtonTornaMenuCfg.Click
         stato = 7
         btnAvanti.Enabled = False
         btnIndietro.Enabled = True
@@ -689,7 +689,7 @@ Partial Public Class Procedura_guidata
         Me.Close()
     End Sub
 
-    Private Sub btnRicercaMan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub btnRicercaMan_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnRicercaMan.Click
         stato = 11
         nuovaTab()
         btnIndietro.Enabled = True
@@ -755,7 +755,7 @@ Partial Public Class Procedura_guidata
 
     End Sub
 
-    Private Sub Btn_InviaCfg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Btn_InviaCfg_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Btn_InviaCfg.Click
         If offline Then
             If Not ricercaOffline() Then
                 stato = 6
@@ -804,7 +804,7 @@ Partial Public Class Procedura_guidata
         showHelp()
     End Sub
 
-    Private Sub ComboBox6_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBox6_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxEnableUscitaAnalogica.SelectedIndexChanged
         Abilita_Disabilita()
     End Sub
 

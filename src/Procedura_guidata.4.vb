@@ -50,12 +50,12 @@ Partial Public Class Procedura_guidata
     ''' Recomputes the whole enable state, so changing the output type also refreshes the switch
     ''' images.
     ''' </summary>
-    Private Sub ComboBoxTipoUscita_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBoxTipoUscita_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxTipoUscita.SelectedIndexChanged
         Abilita_Disabilita()
     End Sub
 
 
-    Private Sub ComboBoxINType_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub ComboBoxINType_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxINType.SelectedIndexChanged
         ' The two DIP pictures show the index in binary, with Dip1 as the low bit: 0 is both off,
         ' 1 is Dip1 on, 2 is Dip2 on, 3 is both on. Any other index, including -1 for no
         ' selection, leaves the images and maxima unchanged.
