@@ -297,8 +297,9 @@ Partial Public Class Procedura_guidata
                 ' The offline probe always uses 2400 baud, parity index 0 and address 1.
                 If checkConnected(possible_com(k), 2400, 0, 1) Then
                     ' se è connesso mostro stato e vado avanti
-                    txtStato.Text = My.Resources.StNonConnesso
-                    sr = False
+                    cmbModbusCom.SelectedIndex = k
+                    showStatoConnesso()
+                    sr = True
                     Return sr
                 End If
             Next

@@ -423,10 +423,6 @@ Partial Public Class Procedura_guidata
 
             End If
 
-            If mCom.Serial_isOpen Then
-                mCom.Serial_Close()
-            End If
-
             pBarReading.Value = 0
             Dim reply(2) As Integer
             ' Registers 46-47 are the channel A input as a float (see getFloat). An empty reply
