@@ -298,6 +298,7 @@ Partial Public Class Procedura_guidata
                 If checkConnected(possible_com(k), 2400, 0, 1) Then
                     ' se è connesso mostro stato e vado avanti
                     cmbModbusCom.SelectedIndex = k
+                    check_fw_rel(possible_com(k), 2400, 0, 1)
                     showStatoConnesso()
                     sr = True
                     Return sr

@@ -156,7 +156,7 @@ Public Class BoardTest
             w.btnSendStrum.PerformClick()
             Assert.Contains(R.SendOk, Seen(0))
             Assert.Equal(Port, w.cmbModbusCom.SelectedItem)
-            Assert.StartsWith(R.StConnesso, w.txtStato.Text)
+            Assert.Equal(R.StConnesso & "200", w.txtStato.Text)
         Finally
             Close(w)
             Board("stop 7")
