@@ -15,6 +15,9 @@ Public Class MenuTest
             Dim again As Procedura_guidata = Shown(New Procedura_guidata())
             Assert.Equal(R.ResourceManager.GetString("StNonConnesso", New Globalization.CultureInfo("it")), again.txtStato.Text)
             Assert.NotEqual(R.ResourceManager.GetString("StNonConnesso", New Globalization.CultureInfo("en")), again.txtStato.Text)
+            Dim form As New ComponentModel.ComponentResourceManager(GetType(Procedura_guidata))
+            Assert.Equal(form.GetString("btnAvanti.Text", New Globalization.CultureInfo("it")), again.btnAvanti.Text)
+            Assert.NotEqual(form.GetString("btnAvanti.Text", New Globalization.CultureInfo("en")), again.btnAvanti.Text)
             Close(again)
         Finally
             Close(w)
