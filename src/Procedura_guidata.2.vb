@@ -510,6 +510,11 @@ Partial Public Class Procedura_guidata
             btnIndietro.Enabled = True
             btnAvanti.Enabled = True
             txtStato.Text = My.Resources.StNonConnesso
+        ElseIf stato = 7 Then
+            stato = 1
+            btnIndietro.Enabled = True
+            btnAvanti.Enabled = False
+            txtStato.Text = My.Resources.StNonConnesso
         ElseIf stato = 8 Then
             stato = 1
             btnIndietro.Enabled = True
@@ -537,6 +542,10 @@ Partial Public Class Procedura_guidata
             stato = 13
             btnIndietro.Enabled = True
             btnAvanti.Enabled = True
+        ElseIf stato = 17 Then
+            stato = 9
+            btnIndietro.Enabled = True
+            btnAvanti.Enabled = False
         End If
 
         nuovaTab()

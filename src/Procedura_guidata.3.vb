@@ -571,9 +571,10 @@ Partial Public Class Procedura_guidata
     Private Sub checkVersione()
         Dim version As Version = Nothing
         Dim pgurl As String = ""
+        Dim MyXmlDoc As Xml.XmlTextReader = Nothing
         Try
             Dim ifn As String = INI_LEGGI(inifile, sezGenerale, keyUpdate, "")
-            Dim MyXmlDoc As New Xml.XmlTextReader(ifn)
+            MyXmlDoc = New Xml.XmlTextReader(ifn)
             ' With no resolver, external DTDs or entities named in the update file are not
             ' fetched.
             MyXmlDoc.XmlResolver = Nothing
@@ -602,9 +603,10 @@ Partial Public Class Procedura_guidata
             End If
 
             MyXmlDoc.Close()
-            ' Version.CompareTo(Nothing) returns a positive value, so a missing version element
-            ' reports "up to date" instead of offering an update.
-            If Reflection.Assembly.GetExecutingAssembly.GetName.Version.CompareTo(version) < 0 Then
+            ' A missing version element, or a root name that does not match, is a failed check.
+            If version Is Nothing Then
+                VisualizzaMsgErrore(My.Resources.Aggiornamento, Nothing)
+            ElseIf Reflection.Assembly.GetExecutingAssembly.GetName.Version.CompareTo(version) < 0 Then
                 If visualizzaConfermaMsg(My.Resources.nuovaVersione) Then
                     Process.Start(pgurl)
                 End If
@@ -613,6 +615,7 @@ Partial Public Class Procedura_guidata
                 visualizzaMsg(My.Resources.versioneAggiornata)
             End If
         Catch ex As Exception
+            If MyXmlDoc IsNot Nothing Then MyXmlDoc.Close()
             VisualizzaMsgErrore(My.Resources.Aggiornamento, ex)
         End Try
 

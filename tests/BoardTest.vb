@@ -179,6 +179,8 @@ Public Class BoardTest
             w.btn_sendClone.PerformClick()
             Assert.Contains(R.SendOk, Seen(0))
             Assert.Equal(12, Master(3).Read_Holding_Registers(5, 1)(0) >> 8)
+            w.btnIndietro.PerformClick()
+            Assert.Same(w.TabPage29, Page(w))
         Finally
             Close(w)
             Board("stop 7")

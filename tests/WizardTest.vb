@@ -16,6 +16,9 @@ Public Class WizardTest
             ToMenu(w)
             Assert.Same(w.TabPage27, Page(w))
             Assert.False(w.btnTestCfg.Enabled)
+            w.btnIndietro.PerformClick()
+            Assert.Same(w.TabPage30, Page(w))
+            w.btnOffline.PerformClick()
             w.ButtonHome.PerformClick()
             Assert.Same(w.TabPage30, Page(w))
         Finally
