@@ -45,7 +45,7 @@ Partial Public Class Procedura_guidata
             NumericUpDownDelay.Value = CDec(INI_LEGGI(ifn, sezMain, keyModResponse, ""))
 
         Catch ex As Exception
-            VisualizzaMsgErrore(My.Resources.ErrLoadFileDef, ex)
+            visualizzaMsgErrore(My.Resources.ErrLoadFileDef, ex)
         End Try
     End Sub
 
@@ -99,13 +99,10 @@ Partial Public Class Procedura_guidata
             mRtu.Address = numModbusAddr.Value
             mRtu.Timeout = 3000
 
-            Dim reply(-1) As Integer
-
             'Scrivi configurazione
-            Dim mb_config(-1) As Byte
             ' Only the first two elements are written at each step. The array is reused for
             ' registers 2-11 in pairs.
-            ReDim reply(2)
+            Dim reply(2) As Integer
 
             reply(0) = ComboBoxNewBaud.SelectedIndex
             Dim tmp As Integer = ComboBoxINType.SelectedIndex
@@ -221,7 +218,6 @@ Partial Public Class Procedura_guidata
         ' together or written values will not read back.
         reply(ind + 1) = bRes(1) * 256 + bRes(0)
         reply(ind + 0) = bRes(3) * 256 + bRes(2)
-        Return
     End Sub
 
     Private Sub sendModbusError(ByRef ex As Exception, ByVal sh As Boolean)
@@ -229,7 +225,7 @@ Partial Public Class Procedura_guidata
             mCom.Serial_Close()
         End If
         If sh Then
-            VisualizzaMsgErrore(My.Resources.SendErr, ex)
+            visualizzaMsgErrore(My.Resources.SendErr, ex)
         End If
     End Sub
 
@@ -284,18 +280,14 @@ Partial Public Class Procedura_guidata
             mRtu.Address = numModbusAddr.Value
             mRtu.Timeout = 300
 
-            Dim reply(-1) As Integer
-
             'preab
             pBar2.Value = 10
             mRtu.Timeout = 600
 
             'leggi configurazione sens1
-            ReDim reply(5)
-            ' The ReDim is replaced by the returned array. Registers 2-6 map to baud, packed
-            ' types, response delay, address/parity and the input start, the same layout
-            ' sendModbus writes.
-            reply = mRtu.Read_Holding_Registers(2, 5)
+            ' Registers 2-6 map to baud, packed types, response delay, address/parity and the
+            ' input start, the same layout sendModbus writes.
+            Dim reply() As Integer = mRtu.Read_Holding_Registers(2, 5)
             If reply.Length = 0 Then
                 rcvModbusError(Nothing)
                 Return False
@@ -346,7 +338,7 @@ Partial Public Class Procedura_guidata
 
     Private Sub rcvModbusError(ByVal ex As Exception)
         If mCom.Serial_isOpen Then mCom.Serial_Close()
-        VisualizzaMsgErrore(My.Resources.ReadErr, ex)
+        visualizzaMsgErrore(My.Resources.ReadErr, ex)
     End Sub
 
     Private Sub btnSendStrum_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnSendStrum.Click
@@ -411,10 +403,9 @@ Partial Public Class Procedura_guidata
             If Not checkConnected(cmbModbusCom.Items(cmbModbusCom.SelectedIndex), CInt(baud), par, numModbusAddr.Value) Then
                 ' The tick carries on after this block, so the read below still runs once after
                 ' the timer stops.
-                Timer4.[Stop]()
+                Timer4.Stop()
                 visualizzaMsg(My.Resources.CambioParModbus)
 
-                txtStato.Text = My.Resources.StNonConnesso
                 stato = 1
                 txtStato.Text = My.Resources.StNonConnesso
                 btnAvanti.Enabled = False
@@ -424,10 +415,9 @@ Partial Public Class Procedura_guidata
             End If
 
             pBarReading.Value = 0
-            Dim reply(2) As Integer
             ' Registers 46-47 are the channel A input as a float (see getFloat). An empty reply
             ' shows 0.
-            reply = mRtu.Read_Holding_Registers(46, 2)
+            Dim reply() As Integer = mRtu.Read_Holding_Registers(46, 2)
             'Valore canale A in ingresso [mA/mV]
             TextBoxIngresso.Text = getFloat(reply, 0)
             pBarReading.Value = 10
@@ -531,8 +521,7 @@ Partial Public Class Procedura_guidata
         Dim fol As New FolderBrowserDialog
         fol.Description = My.Resources.WorkDir
         fol.SelectedPath = wkdir 'impostazioni directory
-        Dim res As DialogResult = fol.ShowDialog()
-        If res = Windows.Forms.DialogResult.OK Then
+        If fol.ShowDialog() = Windows.Forms.DialogResult.OK Then
             wkdir = fol.SelectedPath
             INI_SCRIVI(inifile, sezGenerale, keyWkDir, wkdir)
         End If
@@ -589,7 +578,7 @@ Partial Public Class Procedura_guidata
                     If MyXmlDoc.NodeType = Xml.XmlNodeType.Element Then
                         actelement = MyXmlDoc.Name
 
-                    ElseIf MyXmlDoc.NodeType = xml.XmlNodeType.Text And MyXmlDoc.HasValue Then
+                    ElseIf MyXmlDoc.NodeType = Xml.XmlNodeType.Text And MyXmlDoc.HasValue Then
                         If actelement = "version" Then
                             version = convertVersionDratefen(MyXmlDoc.Value)
                         ElseIf actelement = "url" Then
@@ -605,7 +594,7 @@ Partial Public Class Procedura_guidata
             MyXmlDoc.Close()
             ' A missing version element, or a root name that does not match, is a failed check.
             If version Is Nothing Then
-                VisualizzaMsgErrore(My.Resources.Aggiornamento, Nothing)
+                visualizzaMsgErrore(My.Resources.Aggiornamento, Nothing)
             ElseIf Reflection.Assembly.GetExecutingAssembly.GetName.Version.CompareTo(version) < 0 Then
                 If visualizzaConfermaMsg(My.Resources.nuovaVersione) Then
                     Process.Start(pgurl)
@@ -616,7 +605,7 @@ Partial Public Class Procedura_guidata
             End If
         Catch ex As Exception
             If MyXmlDoc IsNot Nothing Then MyXmlDoc.Close()
-            VisualizzaMsgErrore(My.Resources.Aggiornamento, ex)
+            visualizzaMsgErrore(My.Resources.Aggiornamento, ex)
         End Try
 
     End Sub

@@ -32,14 +32,8 @@ Partial Public Class Procedura_guidata
     Public Function visualizzaConfermaMsg(s As String) As Boolean
 
         Dim f_sub As New frmVisualizzaMessaggio(2, s, Me.Location, Me.Size)
-        Dim v As Boolean
         ' Only OK counts as a confirmation. Closing the dialog any other way returns False.
-        If f_sub.ShowDialog = Windows.Forms.DialogResult.OK Then
-            v = True
-        Else
-            v = False
-        End If
-        Return v
+        Return f_sub.ShowDialog = Windows.Forms.DialogResult.OK
     End Function
 
     Public Sub visualizzaMsg(s As String)
@@ -183,7 +177,7 @@ Partial Public Class Procedura_guidata
 
             setOffline(False)
             Try
-                Dim b As String = CType(cmbModbusBaud.Items(cmbModbusBaud.SelectedIndex), String)
+                Dim b As String = cmbModbusBaud.Items(cmbModbusBaud.SelectedIndex)
 
                 ' Only the text before the first space is used as the baud rate. An item with no
                 ' space makes Substring throw, and the Catch below handles it.
@@ -277,11 +271,7 @@ Partial Public Class Procedura_guidata
     End Sub
 
     Private Function ricercaOffline() As Boolean
-        Dim sr As Boolean
-
-        Dim possible_com() As String = New String() {}
-
-        possible_com = mCom.Get_Serial()
+        Dim possible_com() As String = mCom.Get_Serial()
         ' Ports are ordered by text in reverse, not by number. COM1, COM10 and COM3 are probed as
         ' COM3, COM10, COM1.
         Array.Sort(possible_com)
@@ -300,14 +290,12 @@ Partial Public Class Procedura_guidata
                     cmbModbusCom.SelectedIndex = k
                     check_fw_rel(possible_com(k), 2400, 0, 1)
                     showStatoConnesso()
-                    sr = True
-                    Return sr
+                    Return True
                 End If
             Next
         End If
         txtStato.Text = My.Resources.StNonConnesso
-        sr = False
-        Return sr
+        Return False
     End Function
     Private Sub btnRicercaAut_Click(sender As System.Object, e As System.EventArgs) Handles btnRicercaAut.Click
 
@@ -406,8 +394,7 @@ Partial Public Class Procedura_guidata
             mRtu.nRetry = 3
             mRtu.Timeout = 300
             mRtu.Address = addr ' indirizzo della scheda di prova
-            Dim reply() As Integer = New Integer() {}
-            reply = mRtu.Read_Holding_Registers(0, 1)
+            Dim reply() As Integer = mRtu.Read_Holding_Registers(0, 1)
             ' The device counts as found only if it returns exactly one register and the high byte
             ' of register 0 equals Asc("I"), which is 73.
             If (reply.Length = 1 AndAlso CType(reply(0) / 256, Integer) = Asc("I")) Then
@@ -433,7 +420,6 @@ Partial Public Class Procedura_guidata
     Private Function check_fw_rel(com As String, baud As Integer, p As Integer, addr As Integer) As Boolean
 
 
-        Dim ritorno As Boolean
         Dim parity As System.IO.Ports.Parity
 
         Try
@@ -453,8 +439,7 @@ Partial Public Class Procedura_guidata
             mRtu.nRetry = 1
             mRtu.Timeout = 300
             mRtu.Address = addr ' indirizzo della scheda di prova
-            Dim reply() As Integer = New Integer() {}
-            reply = mRtu.Read_Holding_Registers(1, 1)
+            Dim reply() As Integer = mRtu.Read_Holding_Registers(1, 1)
             If reply.Length = 1 Then
                 ' Any single-register reply is accepted. Its raw value is kept in fw and shown
                 ' after the connected status text.
@@ -605,7 +590,7 @@ Partial Public Class Procedura_guidata
 
         'estrapolo indice delle parita
         s = s.Substring(s.IndexOf(",") + 1)
-        s1 = CType(cmbModbusBaud.Items(Integer.Parse(s1)), String)
+        s1 = cmbModbusBaud.Items(Integer.Parse(s1))
         s1 = s1.Substring(0, s1.IndexOf(" "))
 
         m = s.Substring(0, s.IndexOf(",")) 'indice della parita
@@ -749,7 +734,7 @@ Partial Public Class Procedura_guidata
     Private Function encodeCmb(ByRef c As ComboBox) As String
         ' The stored form is "item text,index", for example "9600,2". If no item is selected,
         ' SelectedIndex is -1 and Items(-1) throws.
-        Return CStr(c.Items(c.SelectedIndex)) & "," & String.Format("{0}", c.SelectedIndex)
+        Return c.Items(c.SelectedIndex) & "," & String.Format("{0}", c.SelectedIndex)
     End Function
 
     Private Sub decodeCmb(ByRef c As ComboBox, ByVal s As String)
