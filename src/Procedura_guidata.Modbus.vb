@@ -540,7 +540,7 @@ Partial Public Class Procedura_guidata
         showHelp()
     End Sub
 
-    Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonHome.Click
+    Private Sub ButtonHome_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ButtonHome.Click
         Timer4.Stop()
         Timer3.Stop()
         Timer2.Stop()
@@ -792,7 +792,7 @@ Partial Public Class Procedura_guidata
         showHelp()
     End Sub
 
-    Private Sub ComboBox6_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxEnableUscitaAnalogica.SelectedIndexChanged
+    Private Sub ComboBoxEnableUscitaAnalogica_SelectedIndexChanged(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ComboBoxEnableUscitaAnalogica.SelectedIndexChanged
         Abilita_Disabilita()
     End Sub
 
