@@ -1,5 +1,4 @@
 Partial Class Procedura_guidata
-    Inherits System.Windows.Forms.Form
 
     Friend WithEvents TextBox5 As System.Windows.Forms.TextBox
     Friend WithEvents Label17 As System.Windows.Forms.Label

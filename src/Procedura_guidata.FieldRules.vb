@@ -2,7 +2,6 @@ Option Explicit On
 
 
 Partial Public Class Procedura_guidata
-    Inherits System.Windows.Forms.Form
 
     'Form esegue l'override del metodo Dispose per pulire l'elenco dei componenti.
     <System.Diagnostics.DebuggerNonUserCode()> _

@@ -1,7 +1,6 @@
 Imports System.IO.Ports
 Imports Controlli
 Partial Public Class Procedura_guidata
-    Inherits System.Windows.Forms.Form
 
     'SERIALE
     Private mCom As New clsSeriale

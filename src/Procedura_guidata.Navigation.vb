@@ -4,7 +4,6 @@ Imports System.IO.Ports
 Imports Controlli
 
 Partial Public Class Procedura_guidata
-    Inherits Form
 
     Public Shared sezGenerale As String = "GENERAL"
     Public Shared sezHelp As String = "HELP-"

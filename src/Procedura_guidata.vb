@@ -1,6 +1,5 @@
 <Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
 Partial Public Class Procedura_guidata
-    Inherits System.Windows.Forms.Form
 
 #Region "Variabili"
 
